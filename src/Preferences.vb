@@ -1,0 +1,3 @@
+Public Class Preferences
+
+End Class
