@@ -46,11 +46,11 @@ Public Class MainForm
         ' Case is ignored through ToLowerInvariant, but surrounding spaces are not trimmed.
         If txtCommand.Text.ToLowerInvariant = "hei" Then
 
-            txtDev1.Text &= Environment.NewLine & "Type - Greetings"
+            txtDev1.Text &= vbCrLf & "Type - Greetings"
             ' Add a line, then drop the first one, so the log keeps a fixed number of lines.
             ' Example: "Type - Command" plus the new line makes two lines, and joining from index
-            ' 1 keeps only the new one. Environment.NewLine is vbCrLf on Windows, so Split finds
-            ' the added break.
+            ' 1 keeps only the new one. The break is added as vbCrLf on every platform, so Split
+            ' finds it.
             Dim strLines As String() = Split(txtDev1.Text, vbCrLf)
             txtDev1.Text = String.Join(vbCrLf, strLines, 1, strLines.Length - 1)
 
@@ -66,140 +66,140 @@ Public Class MainForm
             If R = 1 Then
 
                 objVoice.speak("Hello there!")
-                txtDev1.Text &= Environment.NewLine & "Case - 1"
+                txtDev1.Text &= vbCrLf & "Case - 1"
                 Dim strLines1 As String() = Split(txtDev1.Text, vbCrLf)
                 txtDev1.Text = String.Join(vbCrLf, strLines1, 1, strLines1.Length - 1)
                 'case 1
             ElseIf R = 2 Then
 
                 objVoice.speak("Hi")
-                txtDev1.Text &= Environment.NewLine & "Case - 2"
+                txtDev1.Text &= vbCrLf & "Case - 2"
                 Dim strLines2 As String() = Split(txtDev1.Text, vbCrLf)
                 txtDev1.Text = String.Join(vbCrLf, strLines2, 1, strLines2.Length - 1)
                 'case 2
             ElseIf R = 3 Then
 
 
-                txtDev1.Text &= Environment.NewLine & "Case - 3"
+                txtDev1.Text &= vbCrLf & "Case - 3"
                 Dim strLines3 As String() = Split(txtDev1.Text, vbCrLf)
                 txtDev1.Text = String.Join(vbCrLf, strLines3, 1, strLines3.Length - 1)
                 'case 3
             ElseIf R = 4 Then
 
 
-                txtDev1.Text &= Environment.NewLine & "Case - 4"
+                txtDev1.Text &= vbCrLf & "Case - 4"
                 Dim strLines4 As String() = Split(txtDev1.Text, vbCrLf)
                 txtDev1.Text = String.Join(vbCrLf, strLines4, 1, strLines4.Length - 1)
                 'case 4
             ElseIf R = 5 Then
 
 
-                txtDev1.Text &= Environment.NewLine & "Case - 5"
+                txtDev1.Text &= vbCrLf & "Case - 5"
                 Dim strLines5 As String() = Split(txtDev1.Text, vbCrLf)
                 txtDev1.Text = String.Join(vbCrLf, strLines5, 1, strLines5.Length - 1)
                 'case 5
             ElseIf R = 6 Then
 
 
-                txtDev1.Text &= Environment.NewLine & "Case - 6"
+                txtDev1.Text &= vbCrLf & "Case - 6"
                 Dim strLines6 As String() = Split(txtDev1.Text, vbCrLf)
                 txtDev1.Text = String.Join(vbCrLf, strLines6, 1, strLines6.Length - 1)
                 'case 6
             ElseIf R = 7 Then
 
 
-                txtDev1.Text &= Environment.NewLine & "Case - 7"
+                txtDev1.Text &= vbCrLf & "Case - 7"
                 Dim strLines7 As String() = Split(txtDev1.Text, vbCrLf)
                 txtDev1.Text = String.Join(vbCrLf, strLines7, 1, strLines7.Length - 1)
                 'case 7
             ElseIf R = 8 Then
 
 
-                txtDev1.Text &= Environment.NewLine & "Case - 8"
+                txtDev1.Text &= vbCrLf & "Case - 8"
                 Dim strLines8 As String() = Split(txtDev1.Text, vbCrLf)
                 txtDev1.Text = String.Join(vbCrLf, strLines8, 1, strLines8.Length - 1)
                 'case 8
             ElseIf R = 9 Then
 
 
-                txtDev1.Text &= Environment.NewLine & "Case - 9"
+                txtDev1.Text &= vbCrLf & "Case - 9"
                 Dim strLines9 As String() = Split(txtDev1.Text, vbCrLf)
                 txtDev1.Text = String.Join(vbCrLf, strLines9, 1, strLines9.Length - 1)
                 'case 9
             ElseIf R = 10 Then
 
 
-                txtDev1.Text &= Environment.NewLine & "Case - 10"
+                txtDev1.Text &= vbCrLf & "Case - 10"
                 Dim strLines10 As String() = Split(txtDev1.Text, vbCrLf)
                 txtDev1.Text = String.Join(vbCrLf, strLines10, 1, strLines10.Length - 1)
                 'case 10
             ElseIf R = 11 Then
 
 
-                txtDev1.Text &= Environment.NewLine & "Case - 11"
+                txtDev1.Text &= vbCrLf & "Case - 11"
                 Dim strLines11 As String() = Split(txtDev1.Text, vbCrLf)
                 txtDev1.Text = String.Join(vbCrLf, strLines11, 1, strLines11.Length - 1)
                 'case 11
             ElseIf R = 12 Then
 
 
-                txtDev1.Text &= Environment.NewLine & "Case - 12"
+                txtDev1.Text &= vbCrLf & "Case - 12"
                 Dim strLines12 As String() = Split(txtDev1.Text, vbCrLf)
                 txtDev1.Text = String.Join(vbCrLf, strLines12, 1, strLines12.Length - 1)
                 'case 12
             ElseIf R = 13 Then
 
 
-                txtDev1.Text &= Environment.NewLine & "Case - 13"
+                txtDev1.Text &= vbCrLf & "Case - 13"
                 Dim strLines13 As String() = Split(txtDev1.Text, vbCrLf)
                 txtDev1.Text = String.Join(vbCrLf, strLines13, 1, strLines13.Length - 1)
                 'case 13
             ElseIf R = 14 Then
 
 
-                txtDev1.Text &= Environment.NewLine & "Case - 14"
+                txtDev1.Text &= vbCrLf & "Case - 14"
                 Dim strLines14 As String() = Split(txtDev1.Text, vbCrLf)
                 txtDev1.Text = String.Join(vbCrLf, strLines14, 1, strLines14.Length - 1)
                 'case 14
             ElseIf R = 15 Then
 
 
-                txtDev1.Text &= Environment.NewLine & "Case - 15"
+                txtDev1.Text &= vbCrLf & "Case - 15"
                 Dim strLines15 As String() = Split(txtDev1.Text, vbCrLf)
                 txtDev1.Text = String.Join(vbCrLf, strLines15, 1, strLines15.Length - 1)
                 'case 15
             ElseIf R = 16 Then
 
 
-                txtDev1.Text &= Environment.NewLine & "Case - 16"
+                txtDev1.Text &= vbCrLf & "Case - 16"
                 Dim strLines16 As String() = Split(txtDev1.Text, vbCrLf)
                 txtDev1.Text = String.Join(vbCrLf, strLines16, 1, strLines16.Length - 1)
                 'case 16
             ElseIf R = 17 Then
 
 
-                txtDev1.Text &= Environment.NewLine & "Case - 17"
+                txtDev1.Text &= vbCrLf & "Case - 17"
                 Dim strLines17 As String() = Split(txtDev1.Text, vbCrLf)
                 txtDev1.Text = String.Join(vbCrLf, strLines17, 1, strLines17.Length - 1)
                 'case 17
             ElseIf R = 18 Then
 
 
-                txtDev1.Text &= Environment.NewLine & "Case - 18"
+                txtDev1.Text &= vbCrLf & "Case - 18"
                 Dim strLines18 As String() = Split(txtDev1.Text, vbCrLf)
                 txtDev1.Text = String.Join(vbCrLf, strLines18, 1, strLines18.Length - 1)
                 'case 18
             ElseIf R = 19 Then
 
 
-                txtDev1.Text &= Environment.NewLine & "Case - 19"
+                txtDev1.Text &= vbCrLf & "Case - 19"
                 Dim strLines19 As String() = Split(txtDev1.Text, vbCrLf)
                 txtDev1.Text = String.Join(vbCrLf, strLines19, 1, strLines19.Length - 1)
                 'case 19
             ElseIf R = 20 Then
 
 
-                txtDev1.Text &= Environment.NewLine & "Case - 20"
+                txtDev1.Text &= vbCrLf & "Case - 20"
                 Dim strLines20 As String() = Split(txtDev1.Text, vbCrLf)
                 txtDev1.Text = String.Join(vbCrLf, strLines20, 1, strLines20.Length - 1)
                 'case 20
@@ -255,7 +255,7 @@ Public Class MainForm
             pbxLeftEye.Visible = False
             pbxRightEye.Visible = False
 
-            txtDev2.Text &= Environment.NewLine & "Performing Eyeblink"
+            txtDev2.Text &= vbCrLf & "Performing Eyeblink"
 
         End If
         If pgbBlinkEye.Value = 3 Then
@@ -379,7 +379,7 @@ Public Class MainForm
             pbxRightEye.Visible = True
             ' GetRandom excludes its upper bound, so rx is 50 to 169.
             rx = GetRandom(50, 170)
-            txtDev2.Text &= Environment.NewLine & "Performed Eyeblink - " & rx
+            txtDev2.Text &= vbCrLf & "Performed Eyeblink - " & rx
             Dim strLines As String() = Split(txtDev2.Text, vbCrLf)
             txtDev2.Text = String.Join(vbCrLf, strLines, 1, strLines.Length - 1)
 
@@ -391,7 +391,7 @@ Public Class MainForm
             ry = GetRandom(50, 90)
             ' The new interval (50 to 89 ms) applies from the next tick on.
             TimerBlinkEye.Interval = ry
-            txtDev2.Text &= Environment.NewLine & "Timer1 Interval: - " & ry
+            txtDev2.Text &= vbCrLf & "Timer1 Interval: - " & ry
             Dim strLines As String() = Split(txtDev2.Text, vbCrLf)
             txtDev2.Text = String.Join(vbCrLf, strLines, 1, strLines.Length - 1)
             ' Reset to 0 so the next Increment lands on frame 1.
