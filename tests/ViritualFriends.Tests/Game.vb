@@ -18,6 +18,12 @@ Module Game
         Next
     End Sub
 
+    ''' <summary>Every saved stat with its value, in the order of their names.</summary>
+    Function Stats() As String
+        Dim Names = Settings.Properties.Cast(Of SettingsProperty)().Select(Function(Setting) Setting.Name).OrderBy(Function(Name) Name)
+        Return String.Join(", ", Names.Select(Function(Name) Name & "=" & CStr(Settings(Name))))
+    End Function
+
     ''' <summary>A shown MainForm whose friend already has a name, so it asks for none.</summary>
     Function Started() As MainForm
         ResetSettings()
@@ -40,13 +46,16 @@ Module Game
 
     ''' <summary>
     ''' Answers the dialogs that open next. Replies come in pairs: the text to type (Nothing
-    ''' for none) and the button to press. Returns the captions of the dialogs answered.
+    ''' for none) and the button to press. Returns the captions of the dialogs answered. It gives
+    ''' up after five seconds.
     ''' </summary>
     Function Answer(ByVal ParamArray Replies As String()) As List(Of String)
         Dim Captions As New List(Of String)
         Dim Clock As New Timer With {.Interval = 20}
+        Dim Until = Date.Now.AddSeconds(5)
         AddHandler Clock.Tick,
             Sub()
+                If Date.Now > Until Then Clock.Stop()
                 For Each Dialog As Form In Application.OpenForms
                     Dim Button = Controls(Of Button)(Dialog).FirstOrDefault(Function(B) B.Text.Replace("&", "") = Replies(Captions.Count * 2 + 1))
                     If Button Is Nothing Then Continue For
@@ -65,6 +74,21 @@ Module Game
         Dim Children = Parent.Controls.Cast(Of Control)()
         Return Children.OfType(Of T)().Concat(Children.SelectMany(Function(C) Controls(Of T)(C)))
     End Function
+
+    ''' <summary>
+    ''' Closes a dialog that no answer took within two ticks, so that a test meeting a dialog it
+    ''' did not expect fails instead of waiting for ever.
+    ''' </summary>
+    Private WithEvents Guard As New Timer With {.Interval = 2000, .Enabled = True}
+    Private Unanswered As New List(Of Form)
+
+    Private Sub Guard_Tick(ByVal sender As Object, ByVal e As EventArgs) Handles Guard.Tick
+        Dim Dialogs = Application.OpenForms.Cast(Of Form)().Where(Function(Dialog) Dialog.Modal).ToList()
+        For Each Dialog In Dialogs.Intersect(Unanswered).ToList()
+            Dialog.Close()
+        Next
+        Unanswered = Dialogs
+    End Sub
 
     ''' <summary>Lets the window's timers run until Done holds, for ten seconds at the most.</summary>
     Function WaitFor(ByVal Done As Func(Of Boolean)) As Boolean
