@@ -553,8 +553,8 @@ Public Class MainForm
 
         ' This block runs after the happiness block, so health -4 overrides the mouth image chosen
         ' there. It also writes the saved FriendEyeshadowLevel (2 at -4, 1 at -3), which the blink
-        ' animation then draws. Health 0 and values below -4 match no branch and leave lblHealth
-        ' with its previous text.
+        ' animation then draws. Health 0, a new friend's, shows as 1 does. Values below -4 match no
+        ' branch and leave lblHealth with its previous text.
         If My.Settings.FriendHealthLevel = -4 Then
             lblHealth.Text = "Almost dead"
             pbxMouth.Image = My.Resources.MainMouthScared
@@ -566,7 +566,7 @@ Public Class MainForm
             lblHealth.Text = "Bad"
         ElseIf My.Settings.FriendHealthLevel = -1 Then
             lblHealth.Text = "Sick..."
-        ElseIf My.Settings.FriendHealthLevel = 1 Then
+        ElseIf My.Settings.FriendHealthLevel = 0 Or My.Settings.FriendHealthLevel = 1 Then
             lblHealth.Text = "Average."
         ElseIf My.Settings.FriendHealthLevel = 2 Then
             lblHealth.Text = "Good!"

@@ -20,7 +20,7 @@ Public Class StatusTests
         Using Form = Started()
             For Each Row In {(-4, "Almost dead", 2, Mouths.MainMouthScared), (-3, "Get a doctor!", 1, Mouths.MainMouth), (-2, "Bad", 0, Mouths.MainMouth),
                              (-1, "Sick...", 0, Mouths.MainMouth), (1, "Average.", 0, Mouths.MainMouth), (2, "Good!", 0, Mouths.MainMouth),
-                             (3, "Great!", 0, Mouths.MainMouth), (4, "Impressive!", 0, Mouths.MainMouth), (0, "Impressive!", 0, Mouths.MainMouth)}
+                             (3, "Great!", 0, Mouths.MainMouth), (4, "Impressive!", 0, Mouths.MainMouth), (0, "Average.", 0, Mouths.MainMouth)}
                 Settings.FriendEyeshadowLevel = 0
                 Settings.FriendHealthLevel = Row.Item1
                 Form.UpdateLabels()
