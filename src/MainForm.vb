@@ -1,10 +1,10 @@
 Public Class MainForm
     ''' <summary>
-    ''' rx is the pgbBlinkEye value that ends a blink cycle, and ry is the last timer interval
-    ''' chosen, in ms. Both start at 50.
+    ''' BlinkCycleEnd is the pgbBlinkEye value that ends a blink cycle, and BlinkInterval is the
+    ''' last timer interval chosen, in ms. Both start at 50.
     ''' </summary>
-    Public rx As Integer = 50
-    Public ry As Integer = 50
+    Public BlinkCycleEnd As Integer = 50
+    Public BlinkInterval As Integer = 50
 
 
     Private Sub MainForm_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
@@ -222,9 +222,9 @@ Public Class MainForm
 
     ''' <summary>
     ''' Blink animation. pgbBlinkEye counts frames (Maximum 200). Values 1 to 15 are drawn: 1 open,
-    ''' 2 to 8 closing, 9 to 14 the same images in reverse, 15 open again. From 16 up to rx nothing
-    ''' changes, so that stretch is the pause between blinks. Example: rx 100 at 70 ms per tick
-    ''' gives about 7 seconds per cycle.
+    ''' 2 to 8 closing, 9 to 14 the same images in reverse, 15 open again. From 16 up to
+    ''' BlinkCycleEnd nothing changes, so that stretch is the pause between blinks. Example:
+    ''' BlinkCycleEnd 100 at 70 ms per tick gives about 7 seconds per cycle.
     ''' </summary>
     Private Sub TimerBlinkEye_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TimerBlinkEye.Tick
         pgbBlinkEye.Increment(1)
@@ -377,21 +377,21 @@ Public Class MainForm
             End If
             pbxLeftEye.Visible = True
             pbxRightEye.Visible = True
-            ' GetRandom excludes its upper bound, so rx is 50 to 169.
-            rx = GetRandom(50, 170)
-            txtDev2.Text &= vbCrLf & "Performed Eyeblink - " & rx
+            ' GetRandom excludes its upper bound, so BlinkCycleEnd is 50 to 169.
+            BlinkCycleEnd = GetRandom(50, 170)
+            txtDev2.Text &= vbCrLf & "Performed Eyeblink - " & BlinkCycleEnd
             Dim strLines As String() = Split(txtDev2.Text, vbCrLf)
             txtDev2.Text = String.Join(vbCrLf, strLines, 1, strLines.Length - 1)
 
         End If
-        ' rx must stay at or below pgbBlinkEye.Maximum (200), since Increment stops at Maximum and
-        ' a larger rx would never be reached. rx is at least 50, so this test never falls on a
-        ' drawn frame 1 to 15.
-        If pgbBlinkEye.Value = rx Then
-            ry = GetRandom(50, 90)
+        ' BlinkCycleEnd must stay at or below pgbBlinkEye.Maximum (200), since Increment stops at
+        ' Maximum and a larger value would never be reached. It is at least 50, so this test never
+        ' falls on a drawn frame 1 to 15.
+        If pgbBlinkEye.Value = BlinkCycleEnd Then
+            BlinkInterval = GetRandom(50, 90)
             ' The new interval (50 to 89 ms) applies from the next tick on.
-            TimerBlinkEye.Interval = ry
-            txtDev2.Text &= vbCrLf & "Timer1 Interval: - " & ry
+            TimerBlinkEye.Interval = BlinkInterval
+            txtDev2.Text &= vbCrLf & "Timer1 Interval: - " & BlinkInterval
             Dim strLines As String() = Split(txtDev2.Text, vbCrLf)
             txtDev2.Text = String.Join(vbCrLf, strLines, 1, strLines.Length - 1)
             ' Reset to 0 so the next Increment lands on frame 1.

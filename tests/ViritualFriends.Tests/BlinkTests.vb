@@ -18,12 +18,12 @@ Public Class BlinkTests
             Assert.All(EyesShown.Skip(14), Sub(Shown) Assert.True(Shown))
             Dim Log = Form.txtDev2.Text.Split({vbCrLf}, StringSplitOptions.None)
             Assert.Equal(2, Log.Length)
-            Assert.InRange(Form.rx, 50, 169)
-            Assert.Equal(Form.rx, Frames.Count)
-            Assert.Equal("Performed Eyeblink - " & Form.rx, Log(0))
-            Assert.InRange(Form.ry, 50, 89)
-            Assert.Equal("Timer1 Interval: - " & Form.ry, Log(1))
-            Assert.Equal(Form.ry, Form.TimerBlinkEye.Interval)
+            Assert.InRange(Form.BlinkCycleEnd, 50, 169)
+            Assert.Equal(Form.BlinkCycleEnd, Frames.Count)
+            Assert.Equal("Performed Eyeblink - " & Form.BlinkCycleEnd, Log(0))
+            Assert.InRange(Form.BlinkInterval, 50, 89)
+            Assert.Equal("Timer1 Interval: - " & Form.BlinkInterval, Log(1))
+            Assert.Equal(Form.BlinkInterval, Form.TimerBlinkEye.Interval)
         End Using
     End Sub
 End Class
