@@ -400,10 +400,7 @@ Public Class MainForm
     End Sub
 
     Private Sub ExitToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ExitToolStripMenuItem.Click
-        Dim Ex As Object
-        Ex = MsgBox("Are you sure you want to exit?", MsgBoxStyle.Question + MsgBoxStyle.YesNo, "Viritual Friends")
-
-        If Ex = MsgBoxResult.Yes Then
+        If MsgBox("Are you sure you want to exit?", MsgBoxStyle.Question + MsgBoxStyle.YesNo, "Viritual Friends") = MsgBoxResult.Yes Then
             Me.Close()
         End If
     End Sub
@@ -718,9 +715,7 @@ Public Class MainForm
     End Sub
 
     Private Sub RestartToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RestartToolStripMenuItem.Click
-        Dim Rest As Object
-        Rest = MsgBox("Are you sure you want to restart? Restarting will delete old friend.", MsgBoxStyle.Question + MsgBoxStyle.YesNo, "Restart?")
-        If Rest = MsgBoxResult.Yes Then
+        If MsgBox("Are you sure you want to restart? Restarting will delete old friend.", MsgBoxStyle.Question + MsgBoxStyle.YesNo, "Restart?") = MsgBoxResult.Yes Then
             ' Restart clears the saved stats and sets cash to 2000. The empty name makes
             ' MainForm_Load ask for a new name on the next start.
             My.Settings.FriendAge = 0
