@@ -216,7 +216,7 @@ Public Class MainForm
     ''' </summary>
     Private Sub TimerAge_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TimerAge.Tick
         My.Settings.FriendAge = (My.Settings.FriendAge + 1)
-        lblAge.Text = CStr(My.Settings.FriendAge) & " Hours old"
+        lblAge.Text = My.Settings.FriendAge & " Hours old"
     End Sub
 
 
@@ -515,11 +515,11 @@ Public Class MainForm
     ''' </summary>
     Function UpdateLabels()
         lblName.Text = My.Settings.FriendName
-        lblAge.Text = CStr(My.Settings.FriendAge) & " Hours old"
+        lblAge.Text = My.Settings.FriendAge & " Hours old"
         ' lblBMI also shows FriendFatLevel.
         lblBMI.Text = My.Settings.FriendFatLevel
         lblFatLevel.Text = My.Settings.FriendFatLevel
-        lblCash2.Text = CStr(My.Settings.Cash) & " $"
+        lblCash2.Text = My.Settings.Cash & " $"
         lblDeathPoints.Text = My.Settings.FriendDeathPoints
         lblEyeShadowLevel.Text = My.Settings.FriendEyeshadowLevel
         lblTanLevel.Text = My.Settings.FriendTanLevel
